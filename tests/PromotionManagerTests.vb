@@ -119,7 +119,7 @@ Public Class PromotionManagerTests
     ''' <summary>The addresses that the browser stand-in recorded, once it has written them.</summary>
     Private Shared Function OpenedLinks(log As String) As String()
         For waited = 0 To 5000 Step 100
-            If File.Exists(log) Then Exit For
+            If File.Exists(log) AndAlso New FileInfo(log).Length > 0 Then Exit For
             Threading.Thread.Sleep(100)
         Next
         Return File.ReadAllLines(log)
