@@ -65,6 +65,7 @@ Public Class PromotionManagerTests
     <Fact>
     Public Sub OpenLinkFallsBackToIexploreWhenTheBrowserIsMissing()
         Dim log = UseBrowserStandIn()
+        ' No desktop handler for links is installed either, so the last fallback is the one taken.
         Using dialog As New MoreProducts
             dialog.OpenLink("no-such-browser", "https://example.com/msr")
         End Using
@@ -82,11 +83,11 @@ Public Class PromotionManagerTests
         Assert.False(File.Exists(log))
     End Sub
 
-    Private Shared Sub AssertContents(dialog As Form, texts As String, link As String, backColor As String)
+    Private Shared Sub AssertContents(dialog As MoreProducts, texts As String, link As String, backColor As String)
         Dim labels = {"lblTitle", "lblSubTitle", "lblText1", "lblText2", "lblText3", "lblText4", "lblText5"}
         Assert.Equal(texts, String.Join("|", labels.Select(Function(name) Find(dialog, name).Text)))
         Assert.NotNull(DirectCast(Find(dialog, "pbxMoreProducts"), PictureBox).Image)
-        Assert.Equal(link, DirectCast(dialog, MoreProducts).TellMeMoreURL)
+        Assert.Equal(link, dialog.TellMeMoreURL)
         Dim back = ColorTranslator.FromHtml(backColor).ToArgb()
         Assert.Equal({back, back, back, ColorTranslator.FromHtml("#3C5E91").ToArgb()},
                      {dialog.BackColor.ToArgb(), Find(dialog, "btnOK").BackColor.ToArgb(), Find(dialog, "btnTellMeMore").BackColor.ToArgb(), Find(dialog, "lblTitle").BackColor.ToArgb()})
