@@ -126,10 +126,14 @@ Public Class PromotionManagerTests
         Return File.ReadAllLines(log)
     End Function
 
-    ''' <summary>Puts stubs/ first on PATH and returns the file in which the browser stand-in records the addresses it is given.</summary>
-    Private Shared Function UseBrowserStandIn() As String
+    ''' <summary>Puts stubs/ first on PATH, once for all tests, so that the browser the library starts is the stand-in.</summary>
+    Shared Sub New()
         Dim stubs = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs"))
         Environment.SetEnvironmentVariable("PATH", stubs & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+    End Sub
+
+    ''' <summary>Returns a new file in which the browser stand-in records the addresses it is given.</summary>
+    Private Shared Function UseBrowserStandIn() As String
         Dim log = Path.GetTempFileName()
         File.Delete(log)
         Environment.SetEnvironmentVariable("IEXPLORE_LOG", log)
