@@ -88,9 +88,11 @@ Public Class MoreProducts
         Dim defApp As String = ""
         reg = Registry.ClassesRoot
         Try
-            ' A missing subkey yields Nothing and the chained call throws; the catch below then
+            ' A missing subkey yields Nothing and the next call on it throws; the catch below then
             ' falls back to "iexplore".
-            defApp = reg.OpenSubKey("http").OpenSubKey("shell").OpenSubKey("Open").OpenSubKey("ddeexec").OpenSubKey("Application").GetValue("").ToString()
+            Using httpKey = reg.OpenSubKey("http"), shellKey = httpKey.OpenSubKey("shell"), openKey = shellKey.OpenSubKey("Open"), ddeexecKey = openKey.OpenSubKey("ddeexec"), applicationKey = ddeexecKey.OpenSubKey("Application")
+                defApp = applicationKey.GetValue("").ToString()
+            End Using
 
             If String.IsNullOrEmpty(defApp) Then defApp = "iexplore"
         Catch ex As Exception

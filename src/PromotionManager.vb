@@ -23,6 +23,7 @@ Public Class PromotionManager
     Try
       Dim prodList As ArrayList    'contains all products for which "Tell Me More" button is enabled
       prodList = GetProductsList()
+      If prodList.Count = 0 Then Exit Sub
 
       Dim i As Integer 'random index number in range 1..Products count
       i = SelectRandomIndex(prodList.Count)
@@ -42,6 +43,7 @@ Public Class PromotionManager
       End Select
 
       moreProductsDlg.ShowDialog(parent)
+      moreProductsDlg.Dispose()
     Catch ex As Exception
       ' Any failure is reported to the user rather than passed to the caller.
       MsgBox(ex.Message)

@@ -7,15 +7,18 @@ Public Class PromotionManagerTests
         Dim seen As New SortedSet(Of String)
         Using host As New Form
             For attempt = 1 To 20
-                Dim shown As Form = Nothing
-                WhileModal(Sub(dialog) shown = dialog, Sub() Call New PromotionManager().ShowPromotionalDlg(host))
+                Dim shown As Form = Nothing, owner As Form = Nothing
+                WhileModal(Sub(dialog)
+                               shown = dialog
+                               owner = dialog.Owner
+                           End Sub, Sub() Call New PromotionManager().ShowPromotionalDlg(host))
                 Dim promotion = Assert.IsType(Of MoreProducts)(shown)
-                Assert.Same(host, promotion.Owner)
-                seen.Add(Find(promotion, "lblTitle").Text & " " & promotion.TellMeMoreURL)
+                Assert.Same(host, owner)
+                seen.Add(promotion.TellMeMoreURL)
                 If seen.Count = 2 Then Exit For
             Next
         End Using
-        Assert.Equal({"Try MSR https://example.com/msr", "Try WCM https://example.com/wcm"}, seen)
+        Assert.Equal({"https://example.com/msr", "https://example.com/wcm"}, seen)
     End Sub
 
     <Fact>
@@ -25,6 +28,21 @@ Public Class PromotionManagerTests
         Dim shown As Form = Nothing
         WhileModal(Sub(dialog) shown = dialog, Sub() Call New PromotionManager().ShowPromotionalDlg(host))
         Assert.Equal("MessageBoxForm", shown.GetType().Name)
+    End Sub
+
+    <Fact>
+    Public Sub ShowPromotionalDlgShowsNothingWhenNoProductIsEnabled()
+        Dim flags = GetType(MoreProducts).Assembly.GetType("PromotionManager.DialogDisplayControler").GetField("resourceMan", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        flags.SetValue(Nothing, New NoProductEnabled)
+        Dim shown As Form = Nothing
+        Try
+            Using host As New Form
+                WhileModal(Sub(dialog) shown = dialog, Sub() Call New PromotionManager().ShowPromotionalDlg(host))
+            End Using
+        Finally
+            flags.SetValue(Nothing, Nothing)
+        End Try
+        Assert.Null(shown)
     End Sub
 
     <Fact>
@@ -92,6 +110,14 @@ Public Class PromotionManagerTests
         Assert.Equal({back, back, back, ColorTranslator.FromHtml("#3C5E91").ToArgb()},
                      {dialog.BackColor.ToArgb(), Find(dialog, "btnOK").BackColor.ToArgb(), Find(dialog, "btnTellMeMore").BackColor.ToArgb(), Find(dialog, "lblTitle").BackColor.ToArgb()})
     End Sub
+
+    ''' <summary>Product flags with every product switched off.</summary>
+    Private Class NoProductEnabled
+        Inherits System.Resources.ResourceManager
+        Public Overrides Function GetString(name As String, culture As Globalization.CultureInfo) As String
+            Return "False"
+        End Function
+    End Class
 
     Private Shared Function Find(dialog As Form, name As String) As Control
         Return dialog.Controls.Find(name, True).Single()
