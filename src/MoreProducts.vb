@@ -1,7 +1,4 @@
-Imports System.Net.Mail
-Imports System.Security.Permissions
 Imports Microsoft.Win32
-Imports System.Runtime.Remoting.Messaging
 
 Public Class MoreProducts
     ''' <summary>
