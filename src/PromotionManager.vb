@@ -107,7 +107,7 @@ Public Class PromotionManager
       al.TrimToSize()
       Return al
     Catch ex As Exception
-      Return (Nothing)
+      Return Nothing
     End Try
   End Function
 
@@ -117,8 +117,7 @@ Public Class PromotionManager
       Randomize()
       ' Rnd() returns a value in [0, 1), so this gives 1..productCount; for example, with 3
       ' products and Rnd() = 0.7, 3 * 0.7 + 1 = 3.1 truncates to 3.
-      Dim i As Integer = CInt(Int(productCount * Rnd() + 1))
-      Return i
+      Return CInt(Int(productCount * Rnd() + 1))
     Catch ex As Exception
     End Try
   End Function
